@@ -1,0 +1,910 @@
+''' <summary>
+''' Small tool window that stays on top and never takes keyboard focus, because every action works
+''' by sending Ctrl+C or Ctrl+V to whichever window has focus.
+''' </summary>
+Public Class Form1
+
+    Dim animatedImage As System.Drawing.Bitmap
+
+    ''' <summary>
+    ''' Colors as "#RRGGBB" strings read by the style builder. moiro has no default and is only read
+    ''' once PictureBox1 is no longer black.
+    ''' </summary>
+    Public moiro As String
+    Public haiiro As String
+    Public wakiro As String
+
+    Dim WithEvents Timer1 As New Timer
+    Private Declare Function GetForegroundWindow Lib "user32.dll" () As IntPtr
+    Private Declare Function SetForegroundWindow Lib "user32.dll" (ByVal hWnd As IntPtr) As Integer
+    Private Declare Function GetWindowThreadProcessId Lib "user32.dll" (ByVal hwnd As IntPtr, ByRef lpdwProcessId As Integer) As Integer
+    ''' <summary>
+    ''' Joining this UI thread's input with the editor's thread is what lets SetForegroundWindow
+    ''' hand focus back from this process.
+    ''' </summary>
+    Private Declare Function AttachThreadInput Lib "user32.dll" (ByVal idAttach As Integer, ByVal idAttachTo As Integer, ByVal fAttach As Boolean) As Boolean
+
+    '操作
+    Dim Button1 As New ExButton
+    Dim Button2 As New ExButton2
+    Dim Button3 As New ExButton3
+    Dim Button4 As New ExButton4
+    Dim Button5 As New ExButton5
+
+    Dim a1 As PictureBox ''内部用画像表示ボックス
+    Dim a2 As PictureBox
+
+    ''' <summary>
+    ''' Index 0 is never filled. The loops start at 1 so that the index, the Tag and the number in
+    ''' the resource name are the same.
+    ''' </summary>
+    Dim Picture(710) As exPictureBox ''入力用
+    Dim docomo(200) As exdocomo ''入力用
+    Dim docomo2(200) As exdocomo ''入力用
+    Dim softbank(500) As exsoftbank ''入力用
+    Dim willcom(210) As exwillcom ''入力用
+
+    ''内部
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = "Ｙブログwiki2.1B"
+
+        ' These are non-selectable subclasses, so clicking them leaves the caret and selection in
+        ' the editor.
+        Me.Controls.Add(Button1)
+        Button1.Location = New System.Drawing.Point(80, 2)
+        Button1.Text = "変換"
+        Button1.Size = New System.Drawing.Size(50, 20)
+
+        TabPage1.Controls.Add(Button2)
+        Button2.Location = New System.Drawing.Point(2, 3)
+        Button2.Text = "文字色"
+        Button2.Size = New System.Drawing.Size(50, 20)
+
+        TabPage1.Controls.Add(Button3)
+        Button3.Location = New System.Drawing.Point(2, 43)
+        Button3.Text = "背景"
+        Button3.Size = New System.Drawing.Size(50, 20)
+
+        TabPage1.Controls.Add(Button4)
+        Button4.Location = New System.Drawing.Point(2, 23)
+        Button4.Text = "枠色"
+        Button4.Size = New System.Drawing.Size(50, 20)
+
+        TabPage2.Controls.Add(Button5)
+        Button5.Location = New System.Drawing.Point(2, 3)
+        Button5.Text = "画像"
+        Button5.Size = New System.Drawing.Size(50, 20)
+
+        TabPage1.Text = "wiki1"
+        TabPage2.Text = "wiki2"
+        TabPage3.Text = "au"
+        TabPage4.Text = "docomo"
+        TabPage5.Text = "softbank"
+        TabPage6.Text = "willcom"
+
+        Dim currentFrame As System.Drawing.Image
+        Dim ss As Integer
+        Dim ss2 As Integer
+
+        ss = 0
+        ss2 = 20 '縦幅幅
+        ' Icons are laid out in 20-px cells, 21 per row, and the row wraps when Left reaches 420.
+        ' Rows start at Top 20, below the comment checkbox. Example: icon 22 lands at Left 0, Top
+        ' 40, and icon 23 at Left 20, Top 40.
+        For koko As Integer = 1 To 610
+            ' The resource name must be "ew_icon_a" plus the number. A missing resource gives
+            ' Nothing, and the box stays blank.
+            currentFrame = My.Resources.ResourceManager.GetObject("ew_icon_a" + (koko).ToString)
+
+            Picture(koko) = New exPictureBox
+            Picture(koko).Width = 20
+            Picture(koko).Height = 20
+            Picture(koko).Left = ss
+            Picture(koko).Top = ss2
+            Picture(koko).Visible = True
+            ' Tag carries the icon number that the click handler writes into the markup.
+            Picture(koko).Tag = koko
+            Picture(koko).BorderStyle = BorderStyle.FixedSingle
+            Picture(koko).Image = currentFrame
+            Picture(koko).BackgroundImageLayout = ImageLayout.Zoom
+            TabPage3.Controls.Add(Picture(koko))
+            ss = ss + 20
+            If ss = 420 Then '横幅いっぱいに来たら改行
+                ss = 0
+                ss2 = ss2 + 20
+            End If
+        Next koko
+
+        ss = 0
+        ss2 = 20
+        For koko As Integer = 1 To 200
+            currentFrame = My.Resources.ResourceManager.GetObject("ew_icon_d" + (koko).ToString)
+
+            docomo(koko) = New exdocomo
+            docomo(koko).Width = 20
+            docomo(koko).Height = 20
+            docomo(koko).Left = ss
+            docomo(koko).Top = ss2
+            docomo(koko).Visible = True
+            docomo(koko).Tag = koko
+            docomo(koko).BorderStyle = BorderStyle.FixedSingle
+
+            docomo(koko).Image = currentFrame
+            docomo(koko).BackgroundImageLayout = ImageLayout.Zoom
+            TabPage4.Controls.Add(docomo(koko))
+            ss = ss + 20
+            If ss = 420 Then '横幅いっぱいに来たら改行
+                ss = 0
+                ss2 = ss2 + 20
+            End If
+        Next koko
+        ' ss and ss2 are not reset here, so this second run continues the grid the first docomo
+        ' loop ended.
+        For koko As Integer = 1 To 100
+            ' This run uses resource numbers and Tags from 1000 up. koko 1 loads "ew_icon_d1000"
+            ' and gets Tag 1000.
+            currentFrame = My.Resources.ResourceManager.GetObject("ew_icon_d" + (koko + 999).ToString)
+
+            docomo2(koko) = New exdocomo
+            docomo2(koko).Width = 20
+            docomo2(koko).Height = 20
+            docomo2(koko).Left = ss
+            docomo2(koko).Top = ss2
+            docomo2(koko).Visible = True
+            docomo2(koko).Tag = koko + 999
+            docomo2(koko).BorderStyle = BorderStyle.FixedSingle
+
+            docomo2(koko).Image = currentFrame
+            docomo2(koko).BackgroundImageLayout = ImageLayout.Zoom
+            TabPage4.Controls.Add(docomo2(koko))
+            ss = ss + 20
+            If ss = 420 Then '横幅いっぱいに来たら改行
+                ss = 0
+                ss2 = ss2 + 20
+            End If
+        Next koko
+
+        ss = 0
+        ss2 = 20
+        For koko As Integer = 1 To 500
+            currentFrame = My.Resources.ResourceManager.GetObject("ew_icon_s" + (koko).ToString)
+
+            softbank(koko) = New exsoftbank
+            softbank(koko).Width = 20
+            softbank(koko).Height = 20
+            softbank(koko).Left = ss
+            softbank(koko).Top = ss2
+            softbank(koko).Visible = True
+            softbank(koko).Tag = koko
+            softbank(koko).BorderStyle = BorderStyle.FixedSingle
+            softbank(koko).Image = currentFrame
+            softbank(koko).BackgroundImageLayout = ImageLayout.Zoom
+            TabPage5.Controls.Add(softbank(koko))
+            ss = ss + 20
+            If ss = 420 Then '横幅いっぱいに来たら改行
+                ss = 0
+                ss2 = ss2 + 20
+            End If
+        Next koko
+
+        ss = 0
+        ss2 = 20
+        For koko As Integer = 1 To 210
+            currentFrame = My.Resources.ResourceManager.GetObject("ew_icon_w" + (koko).ToString)
+
+            willcom(koko) = New exwillcom
+            willcom(koko).Width = 20
+            willcom(koko).Height = 20
+            willcom(koko).Left = ss
+            willcom(koko).Top = ss2
+            willcom(koko).Visible = True
+            willcom(koko).Tag = koko
+            willcom(koko).BorderStyle = BorderStyle.FixedSingle
+            willcom(koko).Image = currentFrame
+            willcom(koko).BackgroundImageLayout = ImageLayout.Zoom
+            TabPage6.Controls.Add(willcom(koko))
+            ss = ss + 20
+            If ss = 420 Then '横幅いっぱいに来たら改行
+                ss = 0
+                ss2 = ss2 + 20
+            End If
+        Next koko
+
+        ' TopMost keeps the palette above the editor. The timer started here is what keeps handing
+        ' focus back.
+        TopMost = True
+        Timer1.Interval = 100
+        Timer1.Enabled = True
+        ' Background and border default to white, so the style builder always has a value for them
+        ' until a color dialog is cancelled.
+        haiiro = "#FFFFFF"
+        wakiro = "#FFFFFF"
+    End Sub
+
+
+    Protected Overrides Sub WndProc(ByRef m As Message)
+
+        ' WM_MOUSEACTIVATE is 0x21. Returning 3 (MA_NOACTIVATE) lets clicks reach the controls
+        ' without activating the form, so the editor keeps the caret.
+        Const WM_MOUSEACTIVATE As Integer = 33
+        If m.Msg = WM_MOUSEACTIVATE Then
+            m.Result = New IntPtr(3)
+        Else
+            MyBase.WndProc(m)
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Runs every 100 ms. If this form has become foreground, it gives foreground back to the last
+    ''' other window. Otherwise it records the new foreground window and attaches input to its
+    ''' thread, so later keystrokes reach that window.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' A Static initializer runs once, on the first call. Only the thread id is used; the
+        ' process id out value is discarded.
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        ' LastHandle_ starts as IntPtr.Zero, so a tick that finds this form in front before any
+        ' other window was seen does nothing.
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        ' The own-handle test must come first. Otherwise this form would be recorded as the
+        ' target, and focus would never be returned.
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The timer stops while a list is in use, so it cannot pull focus away and close the dropdown.
+    ''' </summary>
+    Private Sub 書式一覧_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 書式一覧.Click
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 書式一覧_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 書式一覧.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' This is the same handback as Timer1_Tick, run once when the list closes. Its Static
+    ''' LastHandle_ is separate from the timer's, so its first call only records the current window.
+    ''' </summary>
+    Private Sub 書式一覧_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 書式一覧.DropDownClosed
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+        ' The timer resumes only after this handback has run.
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+
+        Form2.Show()
+
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        wakiro = ""
+
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+
+            PictureBox3.BackColor = ColorDialog1.Color
+
+
+            Dim colorObj_1 As Color
+
+            Dim color_1 As String
+
+            colorObj_1 = PictureBox3.BackColor
+            color_1 = colorObj_1.Name.ToString
+
+            If Not (Mid(color_1, 1, 2) = "ff") Then
+                colorObj_1 = PictureBox3.BackColor
+                Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(colorObj_1.Name)
+                wakiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
+            End If
+
+            If Mid(color_1, 1, 2) = "ff" Then
+                wakiro = "#" & Mid(color_1, 3, 8)
+            End If
+
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Same pattern as 書式一覧: click and open stop the timer, and close hands focus back and restarts
+    ''' it.
+    ''' </summary>
+    Private Sub フォント名_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles フォント名.Click
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub フォント名_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles フォント名.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub フォント名_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles フォント名.DropDownClosed
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+
+    End Sub
+
+    Private Sub 文横位置_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文横位置.Click
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 文横位置_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文横位置.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 文横位置_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文横位置.DropDownClosed
+
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+
+    End Sub
+
+    Private Sub 文字サイズ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文字サイズ.Click
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 文字サイズ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文字サイズ.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 文字サイズ_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文字サイズ.DropDownClosed
+
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+
+    End Sub
+
+    Private Sub 文字太さ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文字太さ.Click
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 文字太さ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文字太さ.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 文字太さ_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文字太さ.DropDownClosed
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+
+    End Sub
+
+    Private Sub 文縦位置_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文縦位置.Click
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 文縦位置_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文縦位置.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 文縦位置_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 文縦位置.DropDownClosed
+
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+
+    End Sub
+
+    ''' <summary>
+    ''' Clicking any border setting highlights the border controls. The three red ones are exactly
+    ''' the settings the style builder needs together before it emits a border.
+    ''' </summary>
+    Private Sub 枠位置_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠位置.Click
+        Timer1.Enabled = False
+        枠種類.ForeColor = Color.Red
+        枠太さ.ForeColor = Color.Red
+        枠位置.ForeColor = Color.Red
+        枠幅px.ForeColor = Color.Blue
+        枠高px.ForeColor = Color.Blue
+        文横位置.ForeColor = Color.Blue
+        文縦位置.ForeColor = Color.Blue
+
+    End Sub
+
+    Private Sub 枠位置_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠位置.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 枠位置_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠位置.DropDownClosed
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Same highlighting as 枠位置_Click.
+    ''' </summary>
+    Private Sub 枠種類_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠種類.Click
+        Timer1.Enabled = False
+        枠種類.ForeColor = Color.Red
+        枠太さ.ForeColor = Color.Red
+        枠位置.ForeColor = Color.Red
+        枠幅px.ForeColor = Color.Blue
+        枠高px.ForeColor = Color.Blue
+        文横位置.ForeColor = Color.Blue
+        文縦位置.ForeColor = Color.Blue
+
+    End Sub
+
+    Private Sub 枠種類_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠種類.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 枠種類_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠種類.DropDownClosed
+
+
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+
+    End Sub
+
+    ''' <summary>
+    ''' Same highlighting as 枠位置_Click.
+    ''' </summary>
+    Private Sub 枠太さ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠太さ.Click
+        Timer1.Enabled = False
+        枠種類.ForeColor = Color.Red
+        枠太さ.ForeColor = Color.Red
+        枠位置.ForeColor = Color.Red
+        枠幅px.ForeColor = Color.Blue
+        枠高px.ForeColor = Color.Blue
+        文横位置.ForeColor = Color.Blue
+        文縦位置.ForeColor = Color.Blue
+
+    End Sub
+
+    Private Sub 枠太さ_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠太さ.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 枠太さ_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠太さ.DropDownClosed
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub 枠高px_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠高px.Click
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 枠高px_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠高px.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 枠高px_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠高px.DropDownClosed
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub 枠幅px_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠幅px.Click
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 枠幅px_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠幅px.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 枠幅px_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 枠幅px.DropDownClosed
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' A checkbox has no dropdown, so hover stops the timer and leave restores focus. This keeps
+    ''' the timer from interfering while the box is clicked.
+    ''' </summary>
+    Private Sub auコメント_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles auコメント.MouseHover
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub auコメント_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles auコメント.MouseLeave
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+
+    End Sub
+
+    Private Sub 斜体_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles 斜体.MouseHover
+        Timer1.Enabled = False
+
+    End Sub
+
+    Private Sub 斜体_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 斜体.MouseLeave
+
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+
+    End Sub
+
+    Private Sub dコメント_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles dコメント.MouseHover
+        Timer1.Enabled = False
+
+    End Sub
+
+    Private Sub dコメント_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dコメント.MouseLeave
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+
+    End Sub
+
+    Private Sub sコメント_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles sコメント.MouseHover
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub sコメント_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles sコメント.MouseLeave
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+
+    End Sub
+
+    Private Sub wコメント_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles wコメント.MouseHover
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub wコメント_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles wコメント.MouseLeave
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' The count box also stops the timer on click, so focus is not handed back while a number is
+    ''' typed.
+    ''' </summary>
+    Private Sub 画像枚数_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 画像枚数.MouseClick
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 画像枚数_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles 画像枚数.MouseHover
+        Timer1.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Leaving the box hands focus back to the editor. The typed count stays in the box.
+    ''' </summary>
+    Private Sub 画像枚数_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 画像枚数.MouseLeave
+
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Same stop and handback as the other lists, plus hover and leave for when the list is not
+    ''' opened.
+    ''' </summary>
+    Private Sub 画像位置_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 画像位置.DropDown
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 画像位置_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 画像位置.DropDownClosed
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub 画像位置_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles 画像位置.MouseHover
+        Timer1.Enabled = False
+    End Sub
+
+    Private Sub 画像位置_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 画像位置.MouseLeave
+        Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
+
+        Static LastHandle_ As IntPtr
+        Dim CurrentHandle As IntPtr
+        Dim AppThread As Integer
+
+        CurrentHandle = GetForegroundWindow()
+
+        If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
+            SetForegroundWindow(LastHandle_)
+        ElseIf CurrentHandle <> LastHandle_ Then
+            AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
+            AttachThreadInput(FormThread, AppThread, True)
+            LastHandle_ = CurrentHandle
+        End If
+
+
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub wコメント_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wコメント.CheckedChanged
+
+    End Sub
+End Class

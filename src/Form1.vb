@@ -23,6 +23,15 @@ Public Class Form1
     ''' hand focus back from this process.
     ''' </summary>
     Private Declare Function AttachThreadInput Lib "user32.dll" (ByVal idAttach As Integer, ByVal idAttachTo As Integer, ByVal fAttach As Boolean) As Boolean
+    Private Declare Sub keybd_event Lib "user32.dll" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As IntPtr)
+
+    ''' <summary>
+    ''' Sends one key to the foreground window: up 0 presses the key, 1 releases it.
+    ''' </summary>
+    Private Shared Sub KeyEvent(ByVal vk As Short, ByVal up As Integer)
+        Const KEYEVENTF_KEYUP As Integer = 2
+        keybd_event(CByte(vk), 0, If(up = 1, KEYEVENTF_KEYUP, 0), IntPtr.Zero)
+    End Sub
 
     '操作
     Dim Button1 As New ExButton

@@ -56,7 +56,6 @@ Friend Module Palette
     ''' returns the editor's text once a paste has changed it, or after two seconds.
     ''' </summary>
     Friend Function Paste(ByVal work As Action) As String
-        Main()
         Ui(Sub()
                box.Text = "abc"
                box.SelectAll()

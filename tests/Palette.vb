@@ -59,12 +59,21 @@ Friend Module Palette
         Ui(Sub()
                box.Text = "abc"
                box.SelectAll()
-               box.Focus()
-               SetForegroundWindow(box.FindForm.Handle)
            End Sub)
-        Thread.Sleep(300)
+        ' Keys reach the box only while its form holds the X input focus and the box holds the form's.
+        Dim ready As Boolean
+        Dim until As Date = Now.AddSeconds(5)
+        Do
+            Ui(Sub()
+                   box.Focus()
+                   SetForegroundWindow(box.FindForm.Handle)
+               End Sub)
+            Thread.Sleep(300)
+            ready = Ui(Function() GetForegroundWindow() = box.FindForm.Handle AndAlso box.Focused)
+        Loop Until ready OrElse Now > until
+        Assert.True(ready, Ui(Function() String.Format("No focus for the editor: input focus {0}, editor {1}, box focused {2}", GetForegroundWindow(), box.FindForm.Handle, box.Focused)))
         Ui(work)
-        Dim until As Date = Now.AddSeconds(2)
+        until = Now.AddSeconds(2)
         Do While Ui(Function() box.Text) = "abc" AndAlso Now < until
             Thread.Sleep(50)
         Loop

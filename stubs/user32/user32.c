@@ -1,15 +1,14 @@
 /*
  * Stand-in for Windows' user32.dll on X11, for running the palette under Mono.
  * It is not user32: it holds only the calls Form1 makes, and does their work on the X display.
- * Build: gcc -shared -fPIC -o libuser32.dll.so user32.c -lX11 -lXtst -lpthread
+ * Build: gcc -shared -fPIC -o libuser32.dll.so user32.c -lX11 -lXtst
  * Mono looks for Lib "user32.dll" as libuser32.dll.so.
  */
 #include <X11/Xlib.h>
 #include <X11/keysym.h>
 #include <X11/extensions/XTest.h>
-#include <pthread.h>
 #include <stdint.h>
-#include <stdlib.h>
+#include <stdio.h>
 #include <time.h>
 
 #define KEYEVENTF_KEYUP 2
@@ -57,41 +56,17 @@ int AttachThreadInput(int attach, int attach_to, int do_attach)
     return 1;
 }
 
-/* Keys wait in a queue and are sent in order by a thread with its own connection, DELAY_MS after
-   each call, so that the caller's own X requests (its clipboard work) go out first. */
-struct key {
-    KeySym sym;
-    int press;
-    struct timespec due;
-    struct key *next;
-};
+/* Keys go out on a connection of their own, and the X server holds each one back (XTest's delay)
+   until DELAY_MS after its call, in order, so that the caller's own X requests (its clipboard work)
+   are done first. */
+static Display *keys;
+static long long held_until; /* when the server sends the last key asked for, in ms */
 
-static struct key *first, *last;
-static pthread_mutex_t lock = PTHREAD_MUTEX_INITIALIZER;
-static pthread_cond_t queued = PTHREAD_COND_INITIALIZER;
-static int started;
-
-static void *send_keys(void *unused)
+static long long now_ms(void)
 {
-    Display *own = XOpenDisplay(NULL);
-    for (;;) {
-        pthread_mutex_lock(&lock);
-        while (!first)
-            pthread_cond_wait(&queued, &lock);
-        struct key *k = first;
-        first = k->next;
-        if (!first)
-            last = NULL;
-        pthread_mutex_unlock(&lock);
-        clock_nanosleep(CLOCK_MONOTONIC, TIMER_ABSTIME, &k->due, NULL);
-        KeyCode code = own ? XKeysymToKeycode(own, k->sym) : 0;
-        if (code) {
-            XTestFakeKeyEvent(own, code, k->press, CurrentTime);
-            XFlush(own);
-        }
-        free(k);
-    }
-    return NULL;
+    struct timespec t;
+    clock_gettime(CLOCK_MONOTONIC, &t);
+    return t.tv_sec * 1000LL + t.tv_nsec / 1000000;
 }
 
 void keybd_event(unsigned char vk, unsigned char scan, unsigned int flags, uintptr_t extra)
@@ -103,26 +78,16 @@ void keybd_event(unsigned char vk, unsigned char scan, unsigned int flags, uintp
         sym = XK_a + (vk - 'A');
     else
         return;
-    struct key *k = malloc(sizeof *k);
-    k->sym = sym;
-    k->press = !(flags & KEYEVENTF_KEYUP);
-    k->next = NULL;
-    clock_gettime(CLOCK_MONOTONIC, &k->due);
-    k->due.tv_nsec += DELAY_MS * 1000000L;
-    if (k->due.tv_nsec >= 1000000000L) {
-        k->due.tv_sec++;
-        k->due.tv_nsec -= 1000000000L;
+    if (!keys)
+        keys = XOpenDisplay(NULL);
+    KeyCode code = keys ? XKeysymToKeycode(keys, sym) : 0;
+    if (!code) {
+        fprintf(stderr, "user32 stand-in: no key sent (no X display, or no key for it)\n");
+        return;
     }
-    pthread_mutex_lock(&lock);
-    if (!started) {
-        pthread_t thread;
-        started = pthread_create(&thread, NULL, send_keys, NULL) == 0;
-    }
-    if (last)
-        last->next = k;
-    else
-        first = k;
-    last = k;
-    pthread_cond_signal(&queued);
-    pthread_mutex_unlock(&lock);
+    long long now = now_ms(), start = held_until > now ? held_until : now;
+    long long delay = now + DELAY_MS > start ? now + DELAY_MS - start : 0;
+    held_until = start + delay;
+    XTestFakeKeyEvent(keys, code, !(flags & KEYEVENTF_KEYUP), delay);
+    XFlush(keys);
 }

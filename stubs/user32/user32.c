@@ -81,13 +81,12 @@ void keybd_event(unsigned char vk, unsigned char scan, unsigned int flags, uintp
     if (!keys)
         keys = XOpenDisplay(NULL);
     KeyCode code = keys ? XKeysymToKeycode(keys, sym) : 0;
-    if (!code) {
-        fprintf(stderr, "user32 stand-in: no key sent (no X display, or no key for it)\n");
-        return;
-    }
     long long now = now_ms(), start = held_until > now ? held_until : now;
     long long delay = now + DELAY_MS > start ? now + DELAY_MS - start : 0;
+    if (!code || !XTestFakeKeyEvent(keys, code, !(flags & KEYEVENTF_KEYUP), delay)) {
+        fprintf(stderr, "user32 stand-in: no key sent (no X display, no XTest, or no key for it)\n");
+        return;
+    }
     held_until = start + delay;
-    XTestFakeKeyEvent(keys, code, !(flags & KEYEVENTF_KEYUP), delay);
     XFlush(keys);
 }

@@ -14,7 +14,7 @@
 #define KEYEVENTF_KEYUP 2
 #define DELAY_MS 150
 
-static Display *display; /* the caller's thread */
+static Display *display; /* the focus calls' connection, shared by the threads that call them */
 
 static Display *caller_display(void)
 {

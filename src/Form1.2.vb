@@ -74,7 +74,7 @@ Partial Public Class Form1
                     henkan = "===== " & zanntei & " ====="
                 End If
                 If Form1.書式一覧.SelectedIndex = 6 Then
-                    henkan = "===== " & zanntei & " ====="
+                    henkan = "====== " & zanntei & " ======"
                 End If
 
                 If Form1.書式一覧.SelectedIndex = 7 Then
@@ -265,8 +265,10 @@ Partial Public Class Form1
         End Sub
         Private Sub ExButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Click
             ' The value is cleared before the dialog, so Cancel leaves it empty instead of keeping
-            ' the previous color.
+            ' the previous color, and the preview goes back to black, which the style builder reads as
+            ' no color.
             Form1.moiro = ""
+            Form1.PictureBox1.BackColor = Color.Black
 
             If Form1.ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
@@ -573,9 +575,8 @@ Partial Public Class Form1
             KeyEvent(VK_V, 1)
             KeyEvent(VK_CONTROL, 1)
             ' The count goes up after the paste, so the next click inserts the next image.
-            ' Non-numeric text makes CInt throw InvalidCastException after the paste keys have
-            ' already been sent.
-            Form1.画像枚数.Text = CInt(Form1.画像枚数.Text) + 1
+            ' A count that is empty or no number is left as it is.
+            If IsNumeric(Form1.画像枚数.Text) Then Form1.画像枚数.Text = CInt(Form1.画像枚数.Text) + 1
 
         End Sub
     End Class

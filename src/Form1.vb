@@ -266,7 +266,7 @@ Public Class Form1
         ' target, and focus would never be returned.
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -287,7 +287,8 @@ Public Class Form1
 
     ''' <summary>
     ''' This is the same handback as Timer1_Tick, run once when the list closes. Its Static
-    ''' LastHandle_ is separate from the timer's, so its first call only records the current window.
+    ''' LastHandle_ is separate from the timer's, so its first call only records the current window,
+    ''' unless it is this form.
     ''' </summary>
     Private Sub 書式一覧_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 書式一覧.DropDownClosed
         Static FormThread As Integer = GetWindowThreadProcessId(Me.Handle, 0)
@@ -300,7 +301,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -370,7 +371,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -401,7 +402,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -432,7 +433,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -462,7 +463,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -493,7 +494,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -535,7 +536,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -577,7 +578,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -618,7 +619,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -647,7 +648,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -676,7 +677,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -705,7 +706,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -733,7 +734,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -760,7 +761,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -786,7 +787,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -812,7 +813,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -849,7 +850,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -878,7 +879,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle
@@ -903,7 +904,7 @@ Public Class Form1
 
         If CurrentHandle = Me.Handle AndAlso LastHandle_ <> IntPtr.Zero Then
             SetForegroundWindow(LastHandle_)
-        ElseIf CurrentHandle <> LastHandle_ Then
+        ElseIf CurrentHandle <> LastHandle_ AndAlso CurrentHandle <> Me.Handle Then
             AppThread = GetWindowThreadProcessId(CurrentHandle, 0)
             AttachThreadInput(FormThread, AppThread, True)
             LastHandle_ = CurrentHandle

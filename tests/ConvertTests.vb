@@ -10,6 +10,7 @@ Public Class ConvertTests
     <Theory>
     <InlineData(1, """""abc""""")>
     <InlineData(2, "= abc =")>
+    <InlineData(6, "====== abc ======")>
     <InlineData(8, "{{{:" & vbCrLf & "abc" & vbCrLf & "}}}")>
     <InlineData(11, "[[img(abc)]]")>
     <InlineData(-1, "abc")>

@@ -10,17 +10,12 @@ Public Class PasteTests
                                                       End Sub))
         Assert.Equal("4", Ui(Function() form.画像枚数.Text))
 
-        ' A count that is no number is pasted as it is, then the count up throws.
-        Dim thrown As Exception = Nothing
+        ' A count that is no number is pasted as it is, and stays.
         Assert.Equal("[[attached(x,center)]]", Paste(Sub()
                                                           form.画像枚数.Text = "x"
-                                                          Try
-                                                              Click(button)
-                                                          Catch ex As Reflection.TargetInvocationException
-                                                              thrown = ex.InnerException
-                                                          End Try
+                                                          Click(button)
                                                       End Sub))
-        Assert.IsType(Of InvalidCastException)(thrown)
+        Assert.Equal("x", Ui(Function() form.画像枚数.Text))
     End Sub
 
     <Fact>

@@ -39,7 +39,7 @@ Partial Public Class Form1
                 ' Polls up to 11 times, 100 ms apart, for about 1.1 s in all. DoEvents keeps
                 ' messages flowing while the copy arrives. If nothing arrives, zanntei stays ""
                 ' and the markup wraps empty text.
-                For tumi As Integer = 0 To 10
+                For attempt As Integer = 0 To 10
                     System.Threading.Thread.Sleep(100)
                     My.Application.DoEvents()
                     If Clipboard.ContainsText() Then
@@ -53,7 +53,7 @@ Partial Public Class Form1
                     Else
 
                     End If
-                Next tumi
+                Next attempt
 
                 ' The index checks follow the item order of 書式一覧 in the designer, so reordering
                 ' the items changes the output. Example: 太字 turns "abc" into ""abc"".
@@ -100,7 +100,7 @@ Partial Public Class Form1
                 ' スタイルシート builds one styled cell from every control on the wiki1 tab.
                 If Form1.書式一覧.SelectedIndex = 0 Then
 
-                    Dim cc_moiro As String
+                    Dim cc_mojiiro As String
                     Dim cc_slant As String
                     Dim cc_bold As String
                     Dim cc_font As String
@@ -112,13 +112,13 @@ Partial Public Class Form1
                     Dim cc_yokoi As String
                     Dim cc_tateti As String
 
-                    cc_moiro = ""
+                    cc_mojiiro = ""
                     Dim dddd As System.Drawing.Color
                     dddd = Form1.PictureBox1.BackColor
                     ' PictureBox1 starts Black in the designer, so color is emitted only after a
                     ' text color has been picked.
                     If Not (dddd.Name = "Black") Then
-                        cc_moiro = "color:" & Form1.moiro & ";"
+                        cc_mojiiro = "color:" & Form1.mojiiro & ";"
                     End If
 
 
@@ -158,28 +158,28 @@ Partial Public Class Form1
                     If Form1.枠位置.SelectedIndex = 1 Then
                         If Not (Form1.枠太さ.SelectedIndex = -1) Then
                             If Not (Form1.枠種類.SelectedIndex = -1) Then
-                                cc_wakus = "border-top: " & Form1.枠種類.Text & " " & Form1.枠太さ.Text & "px " & Form1.wakiro & ";"
+                                cc_wakus = "border-top: " & Form1.枠種類.Text & " " & Form1.枠太さ.Text & "px " & Form1.wakuiro & ";"
                             End If
                         End If
                     End If
                     If Form1.枠位置.SelectedIndex = 2 Then
                         If Not (Form1.枠太さ.SelectedIndex = -1) Then
                             If Not (Form1.枠種類.SelectedIndex = -1) Then
-                                cc_wakus = "border-bottom: " & Form1.枠種類.Text & " " & Form1.枠太さ.Text & "px " & Form1.wakiro & ";"
+                                cc_wakus = "border-bottom: " & Form1.枠種類.Text & " " & Form1.枠太さ.Text & "px " & Form1.wakuiro & ";"
                             End If
                         End If
                     End If
                     If Form1.枠位置.SelectedIndex = 3 Then
                         If Not (Form1.枠太さ.SelectedIndex = -1) Then
                             If Not (Form1.枠種類.SelectedIndex = -1) Then
-                                cc_wakus = "border-left: " & Form1.枠種類.Text & " " & Form1.枠太さ.Text & "px " & Form1.wakiro & ";"
+                                cc_wakus = "border-left: " & Form1.枠種類.Text & " " & Form1.枠太さ.Text & "px " & Form1.wakuiro & ";"
                             End If
                         End If
                     End If
                     If Form1.枠位置.SelectedIndex = 4 Then
                         If Not (Form1.枠太さ.SelectedIndex = -1) Then
                             If Not (Form1.枠種類.SelectedIndex = -1) Then
-                                cc_wakus = "border-right: " & Form1.枠種類.Text & " " & Form1.枠太さ.Text & "px " & Form1.wakiro & ";"
+                                cc_wakus = "border-right: " & Form1.枠種類.Text & " " & Form1.枠太さ.Text & "px " & Form1.wakuiro & ";"
                             End If
                         End If
                     End If
@@ -187,7 +187,7 @@ Partial Public Class Form1
                     If Form1.枠位置.SelectedIndex = 5 Then
                         If Not (Form1.枠太さ.SelectedIndex = -1) Then
                             If Not (Form1.枠種類.SelectedIndex = -1) Then
-                                cc_wakus = "border: " & Form1.枠種類.Text & " " & Form1.枠太さ.Text & "px " & Form1.wakiro & ";"
+                                cc_wakus = "border: " & Form1.枠種類.Text & " " & Form1.枠太さ.Text & "px " & Form1.wakuiro & ";"
                             End If
                         End If
                     End If
@@ -239,7 +239,7 @@ Partial Public Class Form1
                     ' Declarations are joined in a fixed order: color, italic, weight, family,
                     ' size, border, height, width, horizontal, vertical. Unset parts are empty
                     ' strings and drop out.
-                    henkan = "||<" + Form1.haiiro + "" + "'"" style='" + cc_moiro + cc_slant + cc_bold + cc_font + cc_size + cc_wakus + cc_wakutaka + cc_wakuhaba + cc_yokoi + cc_tateti + "'" & "``" & zanntei & "||"
+                    henkan = "||<" + Form1.haikeiiro + "" + "'"" style='" + cc_mojiiro + cc_slant + cc_bold + cc_font + cc_size + cc_wakus + cc_wakutaka + cc_wakuhaba + cc_yokoi + cc_tateti + "'" & "``" & zanntei & "||"
                 End If
 
                 ' The markup now replaces the selection on the clipboard. True keeps it there
@@ -267,7 +267,7 @@ Partial Public Class Form1
             ' The value is cleared before the dialog, so Cancel leaves it empty instead of keeping
             ' the previous color, and the preview goes back to black, which the style builder reads as
             ' no color.
-            Form1.moiro = ""
+            Form1.mojiiro = ""
             Form1.PictureBox1.BackColor = Color.Black
 
             If Form1.ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -287,18 +287,18 @@ Partial Public Class Form1
                     colorObj_1 = Form1.PictureBox1.BackColor
                     ' A named color is resolved back to RGB. "Red" becomes "#FF0000".
                     Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(colorObj_1.Name)
-                    Form1.moiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
+                    Form1.mojiiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
                 End If
                 If Mid(color_1, 1, 2) = "ff" Then
                     ' The alpha "ff" is dropped from the hex name. "ff1a2b3c" becomes "#1a2b3c",
                     ' since only six characters remain after position 2.
-                    Form1.moiro = "#" & Mid(color_1, 3, 8)
+                    Form1.mojiiro = "#" & Mid(color_1, 3, 8)
                 End If
             End If
         End Sub
     End Class
     ''' <summary>
-    ''' Background color: goes into haiiro, previewed in PictureBox3, with the same conversion as
+    ''' Background color: goes into haikeiiro, previewed in PictureBox3, with the same conversion as
     ''' ExButton2.
     ''' </summary>
     Public Class ExButton3
@@ -308,7 +308,7 @@ Partial Public Class Form1
         End Sub
         Private Sub ExButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Click
 
-            Form1.haiiro = ""
+            Form1.haikeiiro = ""
             If Form1.ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
                 Form1.PictureBox3.BackColor = Form1.ColorDialog1.Color
@@ -323,16 +323,16 @@ Partial Public Class Form1
                 If Not (Mid(color_1, 1, 2) = "ff") Then
                     colorObj_1 = Form1.PictureBox3.BackColor
                     Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(colorObj_1.Name)
-                    Form1.haiiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
+                    Form1.haikeiiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
                 End If
                 If Mid(color_1, 1, 2) = "ff" Then
-                    Form1.haiiro = "#" & Mid(color_1, 3, 8)
+                    Form1.haikeiiro = "#" & Mid(color_1, 3, 8)
                 End If
             End If
         End Sub
     End Class
     ''' <summary>
-    ''' Border color: goes into wakiro, previewed in PictureBox2, with the same conversion as
+    ''' Border color: goes into wakuiro, previewed in PictureBox2, with the same conversion as
     ''' ExButton2.
     ''' </summary>
     Public Class ExButton4
@@ -342,7 +342,7 @@ Partial Public Class Form1
         End Sub
         Private Sub ExButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Click
 
-            Form1.wakiro = ""
+            Form1.wakuiro = ""
             If Form1.ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
                 Form1.PictureBox2.BackColor = Form1.ColorDialog1.Color
@@ -357,11 +357,11 @@ Partial Public Class Form1
                 If Not (Mid(color_1, 1, 2) = "ff") Then
                     colorObj_1 = Form1.PictureBox2.BackColor
                     Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(colorObj_1.Name)
-                    Form1.wakiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
+                    Form1.wakuiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
 
                 End If
                 If Mid(color_1, 1, 2) = "ff" Then
-                    Form1.wakiro = "#" & Mid(color_1, 3, 8)
+                    Form1.wakuiro = "#" & Mid(color_1, 3, 8)
 
                 End If
             End If

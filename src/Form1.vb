@@ -7,12 +7,12 @@ Public Class Form1
     Dim animatedImage As System.Drawing.Bitmap
 
     ''' <summary>
-    ''' Colors as "#RRGGBB" strings read by the style builder. moiro has no default and is only read
+    ''' Colors as "#RRGGBB" strings read by the style builder. mojiiro has no default and is only read
     ''' once PictureBox1 is no longer black.
     ''' </summary>
-    Public moiro As String
-    Public haiiro As String
-    Public wakiro As String
+    Public mojiiro As String
+    Public haikeiiro As String
+    Public wakuiro As String
 
     Dim WithEvents Timer1 As New Timer
     Private Declare Function GetForegroundWindow Lib "user32.dll" () As IntPtr
@@ -91,133 +91,133 @@ Public Class Form1
         TabPage5.Text = "softbank"
         TabPage6.Text = "willcom"
 
-        Dim currentFrame As System.Drawing.Image
-        Dim ss As Integer
-        Dim ss2 As Integer
+        Dim iconImage As System.Drawing.Image
+        Dim iconLeft As Integer
+        Dim iconTop As Integer
 
-        ss = 0
-        ss2 = 20 '縦幅幅
+        iconLeft = 0
+        iconTop = 20
         ' Icons are laid out in 20-px cells, 21 per row, and the row wraps when Left reaches 420.
         ' Rows start at Top 20, below the comment checkbox. Example: icon 22 lands at Left 0, Top
         ' 40, and icon 23 at Left 20, Top 40.
-        For koko As Integer = 1 To 610
+        For i As Integer = 1 To 610
             ' The resource name must be "ew_icon_a" plus the number. A missing resource gives
             ' Nothing, and the box stays blank.
-            currentFrame = My.Resources.ResourceManager.GetObject("ew_icon_a" + (koko).ToString)
+            iconImage = My.Resources.ResourceManager.GetObject("ew_icon_a" + i.ToString)
 
-            Picture(koko) = New exPictureBox
-            Picture(koko).Width = 20
-            Picture(koko).Height = 20
-            Picture(koko).Left = ss
-            Picture(koko).Top = ss2
-            Picture(koko).Visible = True
+            Picture(i) = New exPictureBox
+            Picture(i).Width = 20
+            Picture(i).Height = 20
+            Picture(i).Left = iconLeft
+            Picture(i).Top = iconTop
+            Picture(i).Visible = True
             ' Tag carries the icon number that the click handler writes into the markup.
-            Picture(koko).Tag = koko
-            Picture(koko).BorderStyle = BorderStyle.FixedSingle
-            Picture(koko).Image = currentFrame
-            Picture(koko).BackgroundImageLayout = ImageLayout.Zoom
-            TabPage3.Controls.Add(Picture(koko))
-            ss = ss + 20
-            If ss = 420 Then '横幅いっぱいに来たら改行
-                ss = 0
-                ss2 = ss2 + 20
+            Picture(i).Tag = i
+            Picture(i).BorderStyle = BorderStyle.FixedSingle
+            Picture(i).Image = iconImage
+            Picture(i).BackgroundImageLayout = ImageLayout.Zoom
+            TabPage3.Controls.Add(Picture(i))
+            iconLeft = iconLeft + 20
+            If iconLeft = 420 Then '横幅いっぱいに来たら改行
+                iconLeft = 0
+                iconTop = iconTop + 20
             End If
-        Next koko
+        Next i
 
-        ss = 0
-        ss2 = 20
-        For koko As Integer = 1 To 200
-            currentFrame = My.Resources.ResourceManager.GetObject("ew_icon_d" + (koko).ToString)
+        iconLeft = 0
+        iconTop = 20
+        For i As Integer = 1 To 200
+            iconImage = My.Resources.ResourceManager.GetObject("ew_icon_d" + i.ToString)
 
-            docomo(koko) = New exdocomo
-            docomo(koko).Width = 20
-            docomo(koko).Height = 20
-            docomo(koko).Left = ss
-            docomo(koko).Top = ss2
-            docomo(koko).Visible = True
-            docomo(koko).Tag = koko
-            docomo(koko).BorderStyle = BorderStyle.FixedSingle
+            docomo(i) = New exdocomo
+            docomo(i).Width = 20
+            docomo(i).Height = 20
+            docomo(i).Left = iconLeft
+            docomo(i).Top = iconTop
+            docomo(i).Visible = True
+            docomo(i).Tag = i
+            docomo(i).BorderStyle = BorderStyle.FixedSingle
 
-            docomo(koko).Image = currentFrame
-            docomo(koko).BackgroundImageLayout = ImageLayout.Zoom
-            TabPage4.Controls.Add(docomo(koko))
-            ss = ss + 20
-            If ss = 420 Then '横幅いっぱいに来たら改行
-                ss = 0
-                ss2 = ss2 + 20
+            docomo(i).Image = iconImage
+            docomo(i).BackgroundImageLayout = ImageLayout.Zoom
+            TabPage4.Controls.Add(docomo(i))
+            iconLeft = iconLeft + 20
+            If iconLeft = 420 Then '横幅いっぱいに来たら改行
+                iconLeft = 0
+                iconTop = iconTop + 20
             End If
-        Next koko
-        ' ss and ss2 are not reset here, so this second run continues the grid the first docomo
-        ' loop ended.
-        For koko As Integer = 1 To 100
-            ' This run uses resource numbers and Tags from 1000 up. koko 1 loads "ew_icon_d1000"
+        Next i
+        ' iconLeft and iconTop are not reset here, so this second run continues the grid the first
+        ' docomo loop ended.
+        For i As Integer = 1 To 100
+            ' This run uses resource numbers and Tags from 1000 up. i = 1 loads "ew_icon_d1000"
             ' and gets Tag 1000.
-            currentFrame = My.Resources.ResourceManager.GetObject("ew_icon_d" + (koko + 999).ToString)
+            iconImage = My.Resources.ResourceManager.GetObject("ew_icon_d" + (i + 999).ToString)
 
-            docomo2(koko) = New exdocomo
-            docomo2(koko).Width = 20
-            docomo2(koko).Height = 20
-            docomo2(koko).Left = ss
-            docomo2(koko).Top = ss2
-            docomo2(koko).Visible = True
-            docomo2(koko).Tag = koko + 999
-            docomo2(koko).BorderStyle = BorderStyle.FixedSingle
+            docomo2(i) = New exdocomo
+            docomo2(i).Width = 20
+            docomo2(i).Height = 20
+            docomo2(i).Left = iconLeft
+            docomo2(i).Top = iconTop
+            docomo2(i).Visible = True
+            docomo2(i).Tag = i + 999
+            docomo2(i).BorderStyle = BorderStyle.FixedSingle
 
-            docomo2(koko).Image = currentFrame
-            docomo2(koko).BackgroundImageLayout = ImageLayout.Zoom
-            TabPage4.Controls.Add(docomo2(koko))
-            ss = ss + 20
-            If ss = 420 Then '横幅いっぱいに来たら改行
-                ss = 0
-                ss2 = ss2 + 20
+            docomo2(i).Image = iconImage
+            docomo2(i).BackgroundImageLayout = ImageLayout.Zoom
+            TabPage4.Controls.Add(docomo2(i))
+            iconLeft = iconLeft + 20
+            If iconLeft = 420 Then '横幅いっぱいに来たら改行
+                iconLeft = 0
+                iconTop = iconTop + 20
             End If
-        Next koko
+        Next i
 
-        ss = 0
-        ss2 = 20
-        For koko As Integer = 1 To 500
-            currentFrame = My.Resources.ResourceManager.GetObject("ew_icon_s" + (koko).ToString)
+        iconLeft = 0
+        iconTop = 20
+        For i As Integer = 1 To 500
+            iconImage = My.Resources.ResourceManager.GetObject("ew_icon_s" + i.ToString)
 
-            softbank(koko) = New exsoftbank
-            softbank(koko).Width = 20
-            softbank(koko).Height = 20
-            softbank(koko).Left = ss
-            softbank(koko).Top = ss2
-            softbank(koko).Visible = True
-            softbank(koko).Tag = koko
-            softbank(koko).BorderStyle = BorderStyle.FixedSingle
-            softbank(koko).Image = currentFrame
-            softbank(koko).BackgroundImageLayout = ImageLayout.Zoom
-            TabPage5.Controls.Add(softbank(koko))
-            ss = ss + 20
-            If ss = 420 Then '横幅いっぱいに来たら改行
-                ss = 0
-                ss2 = ss2 + 20
+            softbank(i) = New exsoftbank
+            softbank(i).Width = 20
+            softbank(i).Height = 20
+            softbank(i).Left = iconLeft
+            softbank(i).Top = iconTop
+            softbank(i).Visible = True
+            softbank(i).Tag = i
+            softbank(i).BorderStyle = BorderStyle.FixedSingle
+            softbank(i).Image = iconImage
+            softbank(i).BackgroundImageLayout = ImageLayout.Zoom
+            TabPage5.Controls.Add(softbank(i))
+            iconLeft = iconLeft + 20
+            If iconLeft = 420 Then '横幅いっぱいに来たら改行
+                iconLeft = 0
+                iconTop = iconTop + 20
             End If
-        Next koko
+        Next i
 
-        ss = 0
-        ss2 = 20
-        For koko As Integer = 1 To 210
-            currentFrame = My.Resources.ResourceManager.GetObject("ew_icon_w" + (koko).ToString)
+        iconLeft = 0
+        iconTop = 20
+        For i As Integer = 1 To 210
+            iconImage = My.Resources.ResourceManager.GetObject("ew_icon_w" + i.ToString)
 
-            willcom(koko) = New exwillcom
-            willcom(koko).Width = 20
-            willcom(koko).Height = 20
-            willcom(koko).Left = ss
-            willcom(koko).Top = ss2
-            willcom(koko).Visible = True
-            willcom(koko).Tag = koko
-            willcom(koko).BorderStyle = BorderStyle.FixedSingle
-            willcom(koko).Image = currentFrame
-            willcom(koko).BackgroundImageLayout = ImageLayout.Zoom
-            TabPage6.Controls.Add(willcom(koko))
-            ss = ss + 20
-            If ss = 420 Then '横幅いっぱいに来たら改行
-                ss = 0
-                ss2 = ss2 + 20
+            willcom(i) = New exwillcom
+            willcom(i).Width = 20
+            willcom(i).Height = 20
+            willcom(i).Left = iconLeft
+            willcom(i).Top = iconTop
+            willcom(i).Visible = True
+            willcom(i).Tag = i
+            willcom(i).BorderStyle = BorderStyle.FixedSingle
+            willcom(i).Image = iconImage
+            willcom(i).BackgroundImageLayout = ImageLayout.Zoom
+            TabPage6.Controls.Add(willcom(i))
+            iconLeft = iconLeft + 20
+            If iconLeft = 420 Then '横幅いっぱいに来たら改行
+                iconLeft = 0
+                iconTop = iconTop + 20
             End If
-        Next koko
+        Next i
 
         ' TopMost keeps the palette above the editor. The timer started here is what keeps handing
         ' focus back.
@@ -226,8 +226,8 @@ Public Class Form1
         Timer1.Enabled = True
         ' Background and border default to white, so the style builder always has a value for them
         ' until a color dialog is cancelled.
-        haiiro = "#FFFFFF"
-        wakiro = "#FFFFFF"
+        haikeiiro = "#FFFFFF"
+        wakuiro = "#FFFFFF"
     End Sub
 
 
@@ -319,7 +319,7 @@ Public Class Form1
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        wakiro = ""
+        wakuiro = ""
 
         If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
@@ -336,11 +336,11 @@ Public Class Form1
             If Not (Mid(color_1, 1, 2) = "ff") Then
                 colorObj_1 = PictureBox3.BackColor
                 Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(colorObj_1.Name)
-                wakiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
+                wakuiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
             End If
 
             If Mid(color_1, 1, 2) = "ff" Then
-                wakiro = "#" & Mid(color_1, 3, 8)
+                wakuiro = "#" & Mid(color_1, 3, 8)
             End If
 
 

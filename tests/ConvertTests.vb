@@ -22,8 +22,8 @@ Public Class ConvertTests
     Public Sub StyleSheetBuildsOneCellFromTheWiki1Controls()
         Dim form = Palette.Main()
         Ui(Sub()
-               form.haiiro = "#FFFFFF"
-               form.wakiro = "#FFFFFF"
+               form.haikeiiro = "#FFFFFF"
+               form.wakuiro = "#FFFFFF"
                form.PictureBox1.BackColor = Color.Black
                form.斜体.Checked = True
                form.文字太さ.SelectedIndex = 2

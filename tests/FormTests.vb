@@ -30,16 +30,16 @@ Public Class FormTests
         Dim form = Palette.Main()
         Dim page = Ui(Function() form.TabPage1)
         AnswerColour(Ui(Function() page.Controls.OfType(Of Form1.ExButton2).Single()), "OK")
-        Assert.Equal("#123456", form.moiro)
+        Assert.Equal("#123456", form.mojiiro)
         Assert.Equal(Color.FromArgb(&H12, &H34, &H56).ToArgb(), Ui(Function() form.PictureBox1.BackColor.ToArgb()))
 
         AnswerColour(Ui(Function() page.Controls.OfType(Of Form1.ExButton3).Single()), "OK")
-        Assert.Equal("#123456", form.haiiro)
+        Assert.Equal("#123456", form.haikeiiro)
         Assert.Equal(Color.FromArgb(&H12, &H34, &H56).ToArgb(), Ui(Function() form.PictureBox3.BackColor.ToArgb()))
 
         Ui(Sub() form.枠位置.ForeColor = Color.Black)
         AnswerColour(Ui(Function() page.Controls.OfType(Of Form1.ExButton4).Single()), "Cancel")
-        Assert.Equal("", form.wakiro)
+        Assert.Equal("", form.wakuiro)
         Assert.Equal({Color.Red, Color.Red, Color.Red, Color.Blue, Color.Blue, Color.Blue, Color.Blue},
                      Ui(Function() {form.枠種類.ForeColor, form.枠太さ.ForeColor, form.枠位置.ForeColor, form.枠幅px.ForeColor, form.枠高px.ForeColor, form.文横位置.ForeColor, form.文縦位置.ForeColor}))
     End Sub

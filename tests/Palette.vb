@@ -21,8 +21,8 @@ Friend Module Palette
                 start.SetApartmentState(ApartmentState.STA)
                 start.Start()
                 Dim until As Date = Now.AddSeconds(30)
-                ' haiiro is the last thing Form1_Load sets.
-                Do While (shown Is Nothing OrElse shown.haiiro Is Nothing) AndAlso Now < until
+                ' haikeiiro is the last thing Form1_Load sets.
+                Do While (shown Is Nothing OrElse shown.haikeiiro Is Nothing) AndAlso Now < until
                     Thread.Sleep(100)
                     shown = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
                 Loop

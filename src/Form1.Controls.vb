@@ -105,7 +105,6 @@ Partial Public Class Form1
                     Dim cc_bold As String
                     Dim cc_font As String
                     Dim cc_size As String
-                    Dim cc_wakuiti As String
                     Dim cc_wakus As String
                     Dim cc_wakutaka As String
                     Dim cc_wakuhaba As String
@@ -113,11 +112,9 @@ Partial Public Class Form1
                     Dim cc_tateti As String
 
                     cc_mojiiro = ""
-                    Dim dddd As System.Drawing.Color
-                    dddd = Form1.PictureBox1.BackColor
                     ' PictureBox1 starts Black in the designer, so color is emitted only after a
                     ' text color has been picked.
-                    If Not (dddd.Name = "Black") Then
+                    If Not (Form1.PictureBox1.BackColor.Name = "Black") Then
                         cc_mojiiro = "color:" & Form1.mojiiro & ";"
                     End If
 
@@ -239,7 +236,7 @@ Partial Public Class Form1
                     ' Declarations are joined in a fixed order: color, italic, weight, family,
                     ' size, border, height, width, horizontal, vertical. Unset parts are empty
                     ' strings and drop out.
-                    henkan = "||<" + Form1.haikeiiro + "" + "'"" style='" + cc_mojiiro + cc_slant + cc_bold + cc_font + cc_size + cc_wakus + cc_wakutaka + cc_wakuhaba + cc_yokoi + cc_tateti + "'" & "``" & zanntei & "||"
+                    henkan = "||<" + Form1.haikeiiro + "'"" style='" + cc_mojiiro + cc_slant + cc_bold + cc_font + cc_size + cc_wakus + cc_wakutaka + cc_wakuhaba + cc_yokoi + cc_tateti + "'``" & zanntei & "||"
                 End If
 
                 ' The markup now replaces the selection on the clipboard. True keeps it there
@@ -274,25 +271,24 @@ Partial Public Class Form1
 
                 Form1.PictureBox1.BackColor = Form1.ColorDialog1.Color
 
-                Dim colorObj_1 As Color
+                Dim pickedColor As Color
 
-                Dim color_1 As String
+                Dim colorName As String
 
-                colorObj_1 = Form1.PictureBox1.BackColor
+                pickedColor = Form1.PictureBox1.BackColor
                 ' Color.Name is a known name such as "Red" for named colors and lowercase ARGB hex
                 ' such as "ff1a2b3c" otherwise.
-                color_1 = colorObj_1.Name.ToString
+                colorName = pickedColor.Name
 
-                If Not (Mid(color_1, 1, 2) = "ff") Then
-                    colorObj_1 = Form1.PictureBox1.BackColor
+                If Not (Mid(colorName, 1, 2) = "ff") Then
                     ' A named color is resolved back to RGB. "Red" becomes "#FF0000".
-                    Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(colorObj_1.Name)
+                    Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(pickedColor.Name)
                     Form1.mojiiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
                 End If
-                If Mid(color_1, 1, 2) = "ff" Then
+                If Mid(colorName, 1, 2) = "ff" Then
                     ' The alpha "ff" is dropped from the hex name. "ff1a2b3c" becomes "#1a2b3c",
                     ' since only six characters remain after position 2.
-                    Form1.mojiiro = "#" & Mid(color_1, 3, 8)
+                    Form1.mojiiro = "#" & Mid(colorName, 3, 8)
                 End If
             End If
         End Sub
@@ -313,20 +309,19 @@ Partial Public Class Form1
 
                 Form1.PictureBox3.BackColor = Form1.ColorDialog1.Color
 
-                Dim colorObj_1 As Color
+                Dim pickedColor As Color
 
-                Dim color_1 As String
+                Dim colorName As String
 
-                colorObj_1 = Form1.PictureBox3.BackColor
-                color_1 = colorObj_1.Name.ToString
+                pickedColor = Form1.PictureBox3.BackColor
+                colorName = pickedColor.Name
 
-                If Not (Mid(color_1, 1, 2) = "ff") Then
-                    colorObj_1 = Form1.PictureBox3.BackColor
-                    Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(colorObj_1.Name)
+                If Not (Mid(colorName, 1, 2) = "ff") Then
+                    Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(pickedColor.Name)
                     Form1.haikeiiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
                 End If
-                If Mid(color_1, 1, 2) = "ff" Then
-                    Form1.haikeiiro = "#" & Mid(color_1, 3, 8)
+                If Mid(colorName, 1, 2) = "ff" Then
+                    Form1.haikeiiro = "#" & Mid(colorName, 3, 8)
                 End If
             End If
         End Sub
@@ -347,21 +342,20 @@ Partial Public Class Form1
 
                 Form1.PictureBox2.BackColor = Form1.ColorDialog1.Color
 
-                Dim colorObj_1 As Color
+                Dim pickedColor As Color
 
-                Dim color_1 As String
+                Dim colorName As String
 
-                colorObj_1 = Form1.PictureBox2.BackColor
-                color_1 = colorObj_1.Name.ToString
+                pickedColor = Form1.PictureBox2.BackColor
+                colorName = pickedColor.Name
 
-                If Not (Mid(color_1, 1, 2) = "ff") Then
-                    colorObj_1 = Form1.PictureBox2.BackColor
-                    Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(colorObj_1.Name)
+                If Not (Mid(colorName, 1, 2) = "ff") Then
+                    Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(pickedColor.Name)
                     Form1.wakuiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
 
                 End If
-                If Mid(color_1, 1, 2) = "ff" Then
-                    Form1.wakuiro = "#" & Mid(color_1, 3, 8)
+                If Mid(colorName, 1, 2) = "ff" Then
+                    Form1.wakuiro = "#" & Mid(colorName, 3, 8)
 
                 End If
             End If

@@ -4,8 +4,6 @@
 ''' </summary>
 Public Class Form1
 
-    Dim animatedImage As System.Drawing.Bitmap
-
     ''' <summary>
     ''' Colors as "#RRGGBB" strings read by the style builder. mojiiro has no default and is only read
     ''' once PictureBox1 is no longer black.
@@ -39,9 +37,6 @@ Public Class Form1
     Dim Button3 As New ExButton3
     Dim Button4 As New ExButton4
     Dim Button5 As New ExButton5
-
-    Dim a1 As PictureBox ''内部用画像表示ボックス
-    Dim a2 As PictureBox
 
     ''' <summary>
     ''' Index 0 is never filled. The loops start at 1 so that the index, the Tag and the number in
@@ -326,21 +321,20 @@ Public Class Form1
             PictureBox3.BackColor = ColorDialog1.Color
 
 
-            Dim colorObj_1 As Color
+            Dim pickedColor As Color
 
-            Dim color_1 As String
+            Dim colorName As String
 
-            colorObj_1 = PictureBox3.BackColor
-            color_1 = colorObj_1.Name.ToString
+            pickedColor = PictureBox3.BackColor
+            colorName = pickedColor.Name
 
-            If Not (Mid(color_1, 1, 2) = "ff") Then
-                colorObj_1 = PictureBox3.BackColor
-                Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(colorObj_1.Name)
+            If Not (Mid(colorName, 1, 2) = "ff") Then
+                Dim myCol As Color = System.Drawing.ColorTranslator.FromHtml(pickedColor.Name)
                 wakuiro = String.Format("#{0:X2}{1:X2}{2:X2}", myCol.R, myCol.G, myCol.B)
             End If
 
-            If Mid(color_1, 1, 2) = "ff" Then
-                wakuiro = "#" & Mid(color_1, 3, 8)
+            If Mid(colorName, 1, 2) = "ff" Then
+                wakuiro = "#" & Mid(colorName, 3, 8)
             End If
 
 
